@@ -1,0 +1,22 @@
+#!/usr/bin/env bash
+# Installs what is missing, builds, and runs the tests under Mono inside Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")"
+pkgs="mono-complete xvfb xauth cups cups-bsd printer-driver-cups-pdf fonts-ipafont-gothic"
+missing=$(for p in $pkgs; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
+if [ -n "$missing" ]; then
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends $missing
+fi
+# The printer: CUPS with the cups-pdf printer (it writes PDF files into ~/PDF) as the default.
+pgrep -x cupsd >/dev/null || cupsd
+for i in 1 2 3 4 5 6 7 8 9 10; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+if ! lpstat -d 2>/dev/null | grep -q "system default destination:"; then
+    lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+    lpadmin -d PDF
+fi
+dotnet build tests/HyperTextEditor.Tests -nologo -v q
+export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
+cd tests/HyperTextEditor.Tests/bin/Debug/net48
+xvfb-run -a mono xunit.console.exe HyperTextEditor.Tests.dll -parallel none |
+    awk '{ print } /Total: / { gsub(/,/, ""); t = $3; f = $7; s = $9 } END { if (t != "") print (t - f - s) " passed, " f " failed" }'
