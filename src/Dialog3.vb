@@ -195,10 +195,10 @@ Public Class Dialog3
                 System.IO.File.Create(Formdat + "\FormWindow8.dat").Close()
                 My.Computer.FileSystem.WriteAllText(Formdat + "\FormWindow9.dat", ComboBox2.Text, False)
                 ' Disabling, setting the interval and re-enabling makes the new period count from
-                ' now. The text is converted to a number, so "3" gives 1000*60*10*3 = 1,800,000
-                ' ms, and "100" gives 60,000,000 ms.
+                ' now. The text is converted to a number of minutes, so "3" gives 1000*60*3 =
+                ' 180,000 ms, and "100" gives 6,000,000 ms.
                 Form1.ASTimer.Enabled = False
-                Form1.ASTimer.Interval = 1000 * 60 * 10 * ComboBox2.Text
+                Form1.ASTimer.Interval = 1000 * 60 * ComboBox2.Text
                 Form1.ASTimer.Enabled = True
             Else
                 ' FormWindow9 is left in place. Load ignores it while FormWindow8 is absent.
@@ -212,7 +212,7 @@ Public Class Dialog3
                 My.Computer.FileSystem.WriteAllText(Formdat + "\FormWindow11.dat", ComboBox1.Text, False)
                 My.Computer.FileSystem.WriteAllText(Formdat + "\FormWindow12.dat", TextBox2.Text, False)
                 Form1.BKTimer.Enabled = False
-                Form1.BKTimer.Interval = 1000 * 60 * 10 * ComboBox1.Text
+                Form1.BKTimer.Interval = 1000 * 60 * ComboBox1.Text
                 Form1.BKTimer.Enabled = True
             Else
                 Form1.BKTimer.Enabled = False

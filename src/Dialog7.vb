@@ -28,10 +28,14 @@ Public Class Dialog7
         '全て置換
 
         Try
-            ' String.Replace compares ordinally and case-sensitively whatever CheckBox1 says, so
-            ' "aAa" with "a" to "b" gives "bAb". An empty search string would throw, but this
-            ' button stays disabled then.
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Replace(Me.TextBox1.Text, Me.TextBox2.Text)
+            ' With CheckBox1 checked String.Replace matches case exactly; unchecked, the case is
+            ' ignored, so "aAa" with "a" to "b" gives "bbb". An empty search string would throw,
+            ' but this button stays disabled then.
+            If Me.CheckBox1.Checked Then
+                Form1.TextBox1.Text = Form1.TextBox1.Text.Replace(Me.TextBox1.Text, Me.TextBox2.Text)
+            Else
+                Form1.TextBox1.Text = System.Text.RegularExpressions.Regex.Replace(Form1.TextBox1.Text, System.Text.RegularExpressions.Regex.Escape(Me.TextBox1.Text), Function(m) Me.TextBox2.Text, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            End If
         Catch ex As Exception
             Dim msg As DialogResult
             msg = MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
@@ -67,7 +71,7 @@ Public Class Dialog7
                     ' to the end and never wraps, so past the last match every click reports not
                     ' found.
                     If KIND > -1 Then
-
+                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -82,7 +86,7 @@ Public Class Dialog7
                     KIND = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.None)
 
                     If KIND > -1 Then
-
+                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -147,7 +151,7 @@ Public Class Dialog7
 
 
                     If KIND > -1 Then
-
+                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -168,7 +172,7 @@ Public Class Dialog7
 
 
                     If KIND > -1 Then
-
+                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

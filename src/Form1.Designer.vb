@@ -188,6 +188,7 @@ Partial Class Form1
         '
         Me.ToolStrip1.AllowItemReorder = True
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip1.ContextMenuStrip = Me.ContextMenuStrip2
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator18, Me.ToolStripButton9, Me.ToolStripButton4, Me.ToolStripSeparator13, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton7, Me.ToolStripSeparator14, Me.ToolStripButton8, Me.ToolStripButton12, Me.ToolStripSeparator15, Me.ToolStripButton10, Me.ToolStripButton11, Me.ToolStripSeparator19, Me.ToolStripButton13, Me.ToolStripButton14, Me.ToolStripButton15})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
