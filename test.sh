@@ -2,7 +2,7 @@
 # Installs what is missing, builds, and runs the tests under Mono inside Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")"
-pkgs="mono-complete xvfb xauth cups cups-bsd printer-driver-cups-pdf fonts-ipafont-gothic"
+pkgs="mono-complete xvfb xauth openbox cups cups-bsd printer-driver-cups-pdf fonts-ipafont-gothic"
 missing=$(for p in $pkgs; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
     apt-get update -qq
@@ -18,5 +18,6 @@ fi
 dotnet build tests/HyperTextEditor.Tests -nologo -v q
 export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 cd tests/HyperTextEditor.Tests/bin/Debug/net48
-xvfb-run -a mono xunit.console.exe HyperTextEditor.Tests.dll -parallel none |
+# openbox: a window manager, without which X ignores maximize and minimize.
+xvfb-run -a sh -c 'openbox & sleep 1; mono xunit.console.exe HyperTextEditor.Tests.dll -parallel none' |
     awk '{ print } /Total: / { gsub(/,/, ""); t = $3; f = $7; s = $9 } END { if (t != "") print (t - f - s) " passed, " f " failed" }'

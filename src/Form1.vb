@@ -440,7 +440,7 @@ Partial Public Class Form1
             Dim h As Single = TextBox1.Font.GetHeight(e.Graphics)
             Dim y As Single = e.MarginBounds.Top
             Do While a < lines.Length AndAlso (y = e.MarginBounds.Top OrElse y + h <= e.MarginBounds.Bottom)
-                e.Graphics.DrawString(lines(a), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, h))
+                e.Graphics.DrawString(lines(a), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Bottom - y), New System.Drawing.StringFormat(System.Drawing.StringFormatFlags.NoWrap))
                 a += 1
                 y += h
             Loop

@@ -12,6 +12,11 @@ Module UI
     ''' <summary>The program's folder (Formdat): the runner sits beside the tests.</summary>
     Friend ReadOnly Formdat As String = IO.Path.GetDirectoryName(Application.ExecutablePath)
 
+    ''' <summary>A settings file that Dialog3 writes beside the program.</summary>
+    Function FormWindow(ByVal n As Integer) As String
+        Return IO.Path.Combine(Formdat, "FormWindow" & n & ".dat")
+    End Function
+
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
                                 For Each job In Work.GetConsumingEnumerable()
