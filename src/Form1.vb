@@ -591,11 +591,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Find and replace share Dialog7, shown modeless beside the window.
+    ''' Find and replace share Dialog7, shown modeless with the window as its owner.
     ''' </summary>
     Private Sub 検索FToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索FToolStripMenuItem.Click, ToolStripButton13.Click, 置換EToolStripMenuItem.Click
         Try
-            Dialog7.Location = New System.Drawing.Point(Me.Right, Me.Top)
             Dialog7.Show(Me)
         Catch ex As Exception
             ErrorBox(ex)
