@@ -6,8 +6,21 @@ Namespace My
 
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
+        Private Shared addedHandler As Boolean
+
+        ' Saved when the application shuts down, while My.Application.SaveMySettingsOnExit is set.
+        Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
+            If My.Application.SaveMySettingsOnExit Then
+                My.Settings.Save()
+            End If
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
+                If Not addedHandler Then
+                    AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                    addedHandler = True
+                End If
                 Return defaultInstance
             End Get
         End Property
