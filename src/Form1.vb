@@ -402,6 +402,8 @@ Partial Public Class Form1
         Try
             If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 PrintDocument1.DocumentName = fln
+                ' A controller of its own: Mono's print dialog and preview each leave theirs in the document
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
                 PrintDocument1.Print()
             End If
         Catch ex As Exception
@@ -420,6 +422,8 @@ Partial Public Class Form1
     Private Sub 印刷プレビューVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印刷プレビューVToolStripMenuItem.Click, ToolStripButton4.Click
         Try
             PrintDocument1.DocumentName = fln
+            ' Mono's preview puts in its own controller only in place of a plain one
+            PrintDocument1.PrintController = New StandardPrintController()
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
             ErrorBox(ex)
@@ -436,11 +440,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
+            ' Mono's printer draws one unit as a point, but its bounds are in hundredths of an inch
+            If Not PrintDocument1.PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+                e.Graphics.ScaleTransform(0.72F, 0.72F)
+            End If
             Dim lines() As String = TextBox1.Lines
             Dim h As Single = TextBox1.Font.GetHeight(e.Graphics)
             Dim y As Single = e.MarginBounds.Top
             Do While a < lines.Length AndAlso (y = e.MarginBounds.Top OrElse y + h <= e.MarginBounds.Bottom)
-                e.Graphics.DrawString(lines(a), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Bottom - y), New System.Drawing.StringFormat(System.Drawing.StringFormatFlags.NoWrap))
+                e.Graphics.DrawString(lines(a), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Height), New System.Drawing.StringFormat(System.Drawing.StringFormatFlags.NoWrap))
                 a += 1
                 y += h
             Loop
