@@ -775,6 +775,7 @@ Partial Class Form1
         '
         'ツールバーを固定するTToolStripMenuItem
         '
+        Me.ツールバーを固定するTToolStripMenuItem.Checked = True
         Me.ツールバーを固定するTToolStripMenuItem.CheckOnClick = True
         Me.ツールバーを固定するTToolStripMenuItem.Name = "ツールバーを固定するTToolStripMenuItem"
         Me.ツールバーを固定するTToolStripMenuItem.Size = New System.Drawing.Size(189, 22)

@@ -732,7 +732,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens the file, folder or program set in the options (FormWindow5.dat).
     ''' </summary>
-    Private Sub 外部ツール起動AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 外部ツール起動AToolStripMenuItem.Click, 外部ファイルを開くToolStripMenuItem.Click
+    Private Sub 外部ツール起動AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 外部ツール起動AToolStripMenuItem.Click, 外部ファイルを開くToolStripMenuItem.Click, ToolStripSplitButton4.ButtonClick
         Try
             If System.IO.File.Exists(FormWindow(5)) Then
                 Process.Start(ReadText(FormWindow(5)))
@@ -767,6 +767,8 @@ Partial Public Class Form1
     Private Sub オプションOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles オプションOToolStripMenuItem.Click, オプションOToolStripMenuItem1.Click
         Try
             Dialog3.ShowDialog()
+            ' Dialog3_Load fills the controls but never clears them, so each time a fresh dialog
+            Dialog3.Dispose()
         Catch ex As Exception
             ErrorBox(ex)
         End Try

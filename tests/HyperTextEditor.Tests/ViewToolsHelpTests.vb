@@ -82,6 +82,14 @@ Public Class ViewToolsHelpTests
                    f.外部ファイルを開くToolStripMenuItem.PerformClick()
                    Application.DoEvents()
                    Assert.Single(seen)
+                   Dim program = Path.Combine(Path.GetTempPath(), "HyperTextEditorExternal.sh")
+                   File.Delete(program & ".ran")
+                   File.WriteAllText(program, "#!/bin/sh" & vbLf & "touch " & program & ".ran" & vbLf)
+                   Process.Start("chmod", "+x " & program).WaitForExit()
+                   File.WriteAllText(UI.FormWindow(5), program)
+                   f.ToolStripSplitButton4.PerformButtonClick()
+                   UI.WaitFor(Function() File.Exists(program & ".ran"))
+                   Assert.True(File.Exists(program & ".ran"))
                End Sub)
     End Sub
 
@@ -110,11 +118,24 @@ Public Class ViewToolsHelpTests
     End Sub
 
     <Fact>
-    Sub OptionsShowDialog3()
+    Sub OptionsShowDialog3AndCancelDiscards()
         UI.Run(Sub(f)
-                   Dim seen = UI.Answer(DialogResult.Cancel)
+                   Dim seen As New List(Of String)
+                   Dim cancel As New System.Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler cancel.Tick, Sub()
+                                               Dim d = Application.OpenForms.OfType(Of HyperTextEditor.Dialog3).FirstOrDefault(Function(w) w.Visible)
+                                               If d Is Nothing Then Return
+                                               seen.Add(d.Text & d.TextBox3.Text & d.CheckBox2.Checked)
+                                               d.TextBox3.Text = "取り消す署名"
+                                               d.CheckBox2.Checked = True
+                                               d.DialogResult = DialogResult.Cancel
+                                           End Sub
+                   cancel.Start()
                    f.オプションOToolStripMenuItem1.PerformClick()
-                   Assert.Equal({HyperTextEditor.My.MyProject.Forms.Dialog3.Text}, seen)
+                   f.オプションOToolStripMenuItem.PerformClick()
+                   cancel.Dispose()
+                   Dim shown = HyperTextEditor.My.MyProject.Forms.Dialog3.Text & "False"
+                   Assert.Equal({shown, shown}, seen)
                End Sub)
     End Sub
 
@@ -147,9 +168,9 @@ Public Class ViewToolsHelpTests
         UI.Run(Sub(f)
                    Assert.Same(f.ContextMenuStrip2, f.ToolStrip1.ContextMenuStrip)
                    f.ツールバーを固定するTToolStripMenuItem.PerformClick()
-                   Assert.Equal(ToolStripGripStyle.Hidden, f.ToolStrip1.GripStyle)
-                   f.ツールバーを固定するTToolStripMenuItem.PerformClick()
                    Assert.Equal(ToolStripGripStyle.Visible, f.ToolStrip1.GripStyle)
+                   f.ツールバーを固定するTToolStripMenuItem.PerformClick()
+                   Assert.Equal(ToolStripGripStyle.Hidden, f.ToolStrip1.GripStyle)
                End Sub)
     End Sub
 
