@@ -9,8 +9,12 @@ if [ -n "$missing" ]; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends $missing
 fi
 # The printer: CUPS with the cups-pdf printer (it writes PDF files into ~/PDF) as the default.
-pgrep -x cupsd >/dev/null || cupsd
-for i in 1 2 3 4 5 6 7 8 9 10; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+# lpstat -r exits 0 either way, so wait for its words; start cupsd again if it is gone.
+for i in $(seq 30); do
+    lpstat -r 2>/dev/null | grep -q "is running" && break
+    pgrep -x cupsd >/dev/null || cupsd
+    sleep 1
+done
 if ! lpstat -d 2>/dev/null | grep -q "system default destination:"; then
     lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
     lpadmin -d PDF
