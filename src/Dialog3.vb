@@ -233,10 +233,20 @@ Public Class Dialog3
             Me.Cursor = Cursors.Default
             Me.Close()
         Catch ex As Exception
-            ' A failure stops the save partway through with no message. Settings handled before it
-            ' stay applied and written.
+            ' A failure, such as a settings file that cannot be written, stops the save partway
+            ' through; settings handled before it stay applied and written. The error box tells
+            ' of it: OK leaves the dialog open, Cancel closes it and exits the whole application.
+            Form1.ToolStripStatusLabel1.Text = "編集中"
             Me.Cursor = Cursors.Default
-            Me.Close()
+            Dim msg As System.Windows.Forms.DialogResult
+            msg = System.Windows.Forms.MessageBox.Show(ex.Message _
+            , "エラー" _
+            , System.Windows.Forms.MessageBoxButtons.OKCancel _
+            , System.Windows.Forms.MessageBoxIcon.Error)
+            If msg = System.Windows.Forms.DialogResult.Cancel Then
+                Me.Close()
+                Application.Exit()
+            End If
         End Try
     End Sub
 

@@ -16,6 +16,13 @@ Public Class StartupTimerTests
                    Dim d = HyperTextEditor.My.MyProject.Forms.Dialog3
                    d.Show()
                    d.CheckBox1.Checked = True
+                   ' A settings file in use by another program: the error box tells of it, the dialog stays.
+                   Using inUse As New FileStream(UI.FormWindow(1), FileMode.Create, FileAccess.Write, FileShare.None)
+                       Dim seen = UI.Answer(DialogResult.OK)
+                       d.Button4.PerformClick()
+                       Assert.Contains("FormWindow1.dat", Assert.Single(seen))
+                   End Using
+                   Assert.True(d.Visible)
                    d.CheckBox2.Checked = True
                    d.CheckBox3.Checked = False
                    d.CheckBox7.Checked = True
