@@ -30,17 +30,24 @@ Public Class Dialog4
     Private Sub 画像として保存SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 画像として保存SToolStripMenuItem.Click
         Try
             '描画先とするImageオブジェクトを作成する
-            Dim canvas As New Bitmap(Me.Width, Me.Height)
-            ' The capture happens before the save dialog opens, so that dialog never appears in
-            ' the picture.
-            Me.DrawToBitmap(canvas, New Rectangle(0, 0, Me.Width, Me.Height))
-            '保存する
-            If Me.SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' Image.Save with only a file name does not pick the format from the chosen
-                ' extension.
-                canvas.Save(Me.SaveFileDialog1.FileName)
-            End If
-            canvas.Dispose()
+            Using canvas As New Bitmap(Me.Width, Me.Height)
+                ' The capture happens before the save dialog opens, so that dialog never appears in
+                ' the picture.
+                Me.DrawToBitmap(canvas, New Rectangle(0, 0, Me.Width, Me.Height))
+                '保存する
+                If Me.SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    ' Image.Save with only a file name does not pick the format from the chosen
+                    ' extension, so it is picked here; any other extension is saved as PNG.
+                    Select Case IO.Path.GetExtension(Me.SaveFileDialog1.FileName).ToLower()
+                        Case ".jpg", ".jpeg"
+                            canvas.Save(Me.SaveFileDialog1.FileName, Imaging.ImageFormat.Jpeg)
+                        Case ".bmp"
+                            canvas.Save(Me.SaveFileDialog1.FileName, Imaging.ImageFormat.Bmp)
+                        Case Else
+                            canvas.Save(Me.SaveFileDialog1.FileName)
+                    End Select
+                End If
+            End Using
         Catch ex As System.Exception
             Dim result As DialogResult = MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             If result = DialogResult.Cancel Then
