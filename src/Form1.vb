@@ -767,7 +767,7 @@ Partial Public Class Form1
     Private Sub オプションOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles オプションOToolStripMenuItem.Click, オプションOToolStripMenuItem1.Click
         Try
             Dialog3.ShowDialog()
-            ' Dialog3_Load fills the controls but never clears them, so each time a fresh dialog
+            ' Dialog3_Load fills the controls but never clears them, so each time a fresh dialog is loaded.
             Dialog3.Dispose()
         Catch ex As Exception
             ErrorBox(ex)
