@@ -23,5 +23,13 @@ dotnet build tests/HyperTextEditor.Tests -nologo -v q
 export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 cd tests/HyperTextEditor.Tests/bin/Debug/net48
 # openbox: a window manager, without which X ignores maximize and minimize.
-xvfb-run -a sh -c 'openbox & sleep 1; mono xunit.console.exe HyperTextEditor.Tests.dll -parallel none' |
-    awk '{ print } /Total: / { gsub(/,/, ""); t = $3; f = $7; s = $9 } END { if (t != "") print (t - f - s) " passed, " f " failed" }'
+# Rarely Mono aborts the runner in libgdiplus ("double free or corruption" as a finalized font
+# is freed) or hangs as the tests' domain unloads, before the report; timeout kills such a run,
+# and a run with no report goes once more.
+log=$(mktemp)
+for try in 1 2; do
+    timeout -s KILL 300 xvfb-run -a sh -c 'openbox & sleep 1; mono xunit.console.exe HyperTextEditor.Tests.dll -parallel none' 2>&1 | tee "$log" || true
+    grep -q "Total: " "$log" && break
+done
+awk '/Total: / { gsub(/,/, ""); t = $3; f = $7; s = $9 } END { if (t == "") { print "the runner gave no report"; exit 1 }
+    print (t - f - s) " passed, " f " failed"; exit (f > 0) }' "$log"
