@@ -156,20 +156,20 @@ Partial Public Class Form1
     ''' </summary>
     Dim Reader As System.IO.StreamReader
     Dim TextBoxmo As String = "OK"
-    Dim Filne As String
+    Dim FilePath As String
     ''' <summary>
     ''' This starts as 無題, not as an empty string, so a check for an empty name never matches its
     ''' starting value.
     ''' </summary>
     Dim fln As String = "無題"
-    Dim ZU As Integer
+    Dim ZoomSteps As Integer
     ''' <summary>
     ''' This is the folder of the running executable, read once per form instance. For
     ''' C:\Apps\Editor\Editor.exe it is C:\Apps\Editor, with no trailing separator, so file names
     ''' need Path.Combine or an explicit backslash rather than plain concatenation.
     ''' </summary>
     Dim Formdat As String = Path.GetDirectoryName(Application.ExecutablePath)
-    Dim a As Integer
+    Dim NextLine As Integer
 
     ''' <summary>
     ''' The field initializers below the control list, such as Formdat, fln and TextBoxmo, run
@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' Takes the document's file (Nothing for a new one) as its name and title, as saved.
     ''' </summary>
     Private Sub SetFile(ByVal file As String)
-        Filne = file
+        FilePath = file
         If file Is Nothing Then
             fln = "無題"
         Else
@@ -249,7 +249,7 @@ Partial Public Class Form1
         If fln = "無題" Then
             Return SaveAs()
         End If
-        SaveFile(Filne)
+        SaveFile(FilePath)
         Return True
     End Function
 
@@ -431,11 +431,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint
-        a = 0
+        NextLine = 0
     End Sub
 
     ''' <summary>
-    ''' Draws the text line after line (a is the next line) in TextBox1's font within the margins,
+    ''' Draws the text line after line from NextLine on, in TextBox1's font within the margins,
     ''' at least one line a page, and asks for another page while lines are left.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -447,12 +447,12 @@ Partial Public Class Form1
             Dim lines() As String = TextBox1.Lines
             Dim h As Single = TextBox1.Font.GetHeight(e.Graphics)
             Dim y As Single = e.MarginBounds.Top
-            Do While a < lines.Length AndAlso (y = e.MarginBounds.Top OrElse y + h <= e.MarginBounds.Bottom)
-                e.Graphics.DrawString(lines(a), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Height), New System.Drawing.StringFormat(System.Drawing.StringFormatFlags.NoWrap))
-                a += 1
+            Do While NextLine < lines.Length AndAlso (y = e.MarginBounds.Top OrElse y + h <= e.MarginBounds.Bottom)
+                e.Graphics.DrawString(lines(NextLine), TextBox1.Font, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Height), New System.Drawing.StringFormat(System.Drawing.StringFormatFlags.NoWrap))
+                NextLine += 1
                 y += h
             Loop
-            e.HasMorePages = a < lines.Length
+            e.HasMorePages = NextLine < lines.Length
         Catch ex As Exception
             ErrorBox(ex)
         End Try
@@ -678,15 +678,15 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' ZU counts the zoom steps of a tenth each; 0 goes back to 1.
+    ''' ZoomSteps counts steps of a tenth each; 0 goes back to 1.
     ''' </summary>
     Private Sub Zoom(ByVal steps As Integer)
         If steps = 0 Then
-            ZU = 0
+            ZoomSteps = 0
         Else
-            ZU = Math.Max(ZU + steps, -9)
+            ZoomSteps = Math.Max(ZoomSteps + steps, -9)
         End If
-        TextBox1.ZoomFactor = 1 + ZU / 10
+        TextBox1.ZoomFactor = 1 + ZoomSteps / 10
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click, 拡大ToolStripMenuItem.Click
@@ -935,7 +935,7 @@ Partial Public Class Form1
     Private Sub ASTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ASTimer.Tick
         Try
             If fln <> "無題" AndAlso TextBoxmo <> "OK" Then
-                SaveFile(Filne)
+                SaveFile(FilePath)
             End If
         Catch ex As Exception
             ErrorBox(ex)
