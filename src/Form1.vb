@@ -1,11 +1,7 @@
 Option Explicit On
 Imports System
 Imports System.IO
-Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
-Imports System.Runtime.InteropServices
-Imports System.Runtime.Serialization.Formatters
-Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.Windows.Forms
 Imports iTextSharp.text
 Imports iTextSharp.text.pdf
