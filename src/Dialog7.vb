@@ -56,7 +56,7 @@ Public Class Dialog7
 
             Else
                 If Me.CheckBox1.Checked Then
-                    Dim KIND As Integer
+                    Dim found As Integer
 
                     ' Moves the caret past the current selection, which is the previous match, so
                     ' Find does not report that same match again.
@@ -65,28 +65,28 @@ Public Class Dialog7
                     ' With the default HideSelection, the match Find selects is visible only while
                     ' the editor has focus.
                     Form1.TextBox1.Focus()
-                    KIND = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.MatchCase)
+                    found = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.MatchCase)
 
                     ' Find returns -1 when there is no match. The search runs only from the caret
                     ' to the end and never wraps, so past the last match every click reports not
                     ' found.
-                    If KIND > -1 Then
-                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
+                    If found > -1 Then
+                        Form1.TextBox1.Select(found, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End If
 
                 Else
-                    Dim KIND As Integer
+                    Dim found As Integer
 
                     Form1.TextBox1.SelectionStart += Form1.TextBox1.SelectionLength
                     Form1.TextBox1.SelectionLength = 0
                     Form1.TextBox1.Focus()
-                    KIND = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.None)
+                    found = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.None)
 
-                    If KIND > -1 Then
-                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
+                    If found > -1 Then
+                        Form1.TextBox1.Select(found, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -137,7 +137,7 @@ Public Class Dialog7
 
             Else
                 If Me.CheckBox1.Checked Then
-                    Dim KIND As Integer
+                    Dim found As Integer
 
                     ' Replaces only a selection that equals the search text, so the first click
                     ' with no match selected just finds one.
@@ -147,18 +147,18 @@ Public Class Dialog7
                     Form1.TextBox1.SelectionStart += Form1.TextBox1.SelectionLength
                     Form1.TextBox1.SelectionLength = 0
                     Form1.TextBox1.Focus()
-                    KIND = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.MatchCase)
+                    found = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.MatchCase)
 
 
-                    If KIND > -1 Then
-                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
+                    If found > -1 Then
+                        Form1.TextBox1.Select(found, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End If
 
                 Else
-                    Dim KIND As Integer
+                    Dim found As Integer
 
                     ' The True argument makes this comparison ignore case, as the unchecked box
                     ' asks.
@@ -168,11 +168,11 @@ Public Class Dialog7
                     Form1.TextBox1.SelectionStart += Form1.TextBox1.SelectionLength
                     Form1.TextBox1.SelectionLength = 0
                     Form1.TextBox1.Focus()
-                    KIND = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.None)
+                    found = Form1.TextBox1.Find(Me.TextBox1.Text, Form1.TextBox1.SelectionStart, RichTextBoxFinds.None)
 
 
-                    If KIND > -1 Then
-                        Form1.TextBox1.Select(KIND, Me.TextBox1.Text.Length)
+                    If found > -1 Then
+                        Form1.TextBox1.Select(found, Me.TextBox1.Text.Length)
                     Else
                         MessageBox.Show("見つかりません。", "HyperTextEditor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
