@@ -36,14 +36,11 @@ Public Class Dialog3
             ' not from files. 0.5 is the only transparency value this dialog ever sets.
             If Form1.Opacity = 0.5 Then
                 CheckBox1.Checked = True
-                CheckBox1.Checked = True
             End If
             If Form1.MenuStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode Then
                 CheckBox3.Checked = True
-                CheckBox3.Checked = True
             End If
             If Form1.TopMost = True Then
-                CheckBox2.Checked = True
                 CheckBox2.Checked = True
             End If
             If IO.File.Exists(Formdat + "\FormWindow4.dat") = True Then
@@ -65,9 +62,6 @@ Public Class Dialog3
                 ' FormWindow9 is read only when FormWindow8 exists. If it is missing, the
                 ' exception ends the load and closes the dialog.
                 ComboBox2.Text = My.Computer.FileSystem.ReadAllText(Formdat + "\FormWindow9.dat")
-            End If
-            If IO.File.Exists(Formdat + "\FormWindow6.dat") = True Then
-                    TextBox3.Text = My.Computer.FileSystem.ReadAllText(Formdat + "\FormWindow6.dat")
             End If
             If IO.File.Exists(Formdat + "\FormWindow13.dat") = True Then
                 CheckBox8.Checked = True
@@ -119,7 +113,6 @@ Public Class Dialog3
             Form1.ToolStripStatusLabel1.Text = "設定ファイルに保存中..."
 
             If CheckBox1.Checked = True Then
-                Form1.Opacity = 0.5
                 Form1.Opacity = 0.5
                 System.IO.File.Create(Formdat + "\FormWindow1.dat").Close()
             Else
@@ -357,10 +350,10 @@ Public Class Dialog3
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
-            If IO.File.Exists(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\HyperTextEditor_Help.chm") = True Then
+            If IO.File.Exists(Formdat & "\HyperTextEditor_Help.chm") = True Then
                 ' Process.Start opens the help file with whatever viewer is associated with .chm
                 ' files.
-                System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\HyperTextEditor_Help.chm")
+                System.Diagnostics.Process.Start(Formdat & "\HyperTextEditor_Help.chm")
             Else
                 MsgBox("HyperTextEditor_Help.chm" + "が見つかりません。")
             End If
